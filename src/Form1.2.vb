@@ -30,7 +30,7 @@ Partial Public Class Form1
         ' The scroll value is zero-based and the files are numbered from 1, so value 2 loads
         ' "hat3.png". The addition happens before the string joins because "+" binds tighter than
         ' "&". A missing file makes the Bitmap constructor throw.
-        Dim hatz As New Bitmap(resourcesPath & "\hat\hat" & hatScroll.Value + 1 & ".png")
+        Dim hatz As New Bitmap(resourcesPath & "/hat/hat" & hatScroll.Value + 1 & ".png")
         ' Draws into a fixed 96 x 96 area whatever the source file's size.
         gn8.DrawImage(hatz, 0, 0, 96, 96)
         hatcolorpreview.Image = _Hat

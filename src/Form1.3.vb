@@ -32,7 +32,7 @@ Partial Public Class Form1
 
                     ' Scroll values start at 0 and file numbers at 1, so a value of 0 loads
                     ' hair1.png.
-                    Dim temp2 As New Bitmap(resourcesPath + "\hair\hair" + CStr(hairScroll.Value + 1) + ".png")
+                    Dim temp2 As New Bitmap(resourcesPath + "/hair/hair" + CStr(hairScroll.Value + 1) + ".png")
 
                     gn.DrawImage(temp2, 0, 0, 96, 96)
                     hcolorPreview.Image = img
@@ -60,7 +60,7 @@ Partial Public Class Form1
                 'eyebrow
                 gn2.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\brow\brow" + CStr(BrowScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/brow/brow" + CStr(BrowScroll.Value + 1) + ".png")
 
                 gn2.DrawImage(temp2, 0, 0, 96, 96)
                 bcolorPreview.Image = img2
@@ -80,7 +80,7 @@ Partial Public Class Form1
                 'eyes
                 gn3.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\eyes\eye" + CStr(EyeScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/eyes/eye" + CStr(EyeScroll.Value + 1) + ".png")
 
                 gn3.DrawImage(temp2, 0, 0, 96, 96)
                 ecolorpreview.Image = img3
@@ -96,7 +96,7 @@ Partial Public Class Form1
                 'nose
                 gn4.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\nose\nose" + CStr(NoseScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/nose/nose" + CStr(NoseScroll.Value + 1) + ".png")
 
                 gn4.DrawImage(temp2, 0, 0, 96, 96)
                 ncolorpreview.Image = img4
@@ -113,7 +113,7 @@ Partial Public Class Form1
 
                 gn5.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\lip\lip" + CStr(LipScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/lip/lip" + CStr(LipScroll.Value + 1) + ".png")
 
                 gn5.DrawImage(temp2, 0, 0, 96, 96)
                 lcolorpreview.Image = img5
@@ -129,7 +129,7 @@ Partial Public Class Form1
                 'ex
                 gn6.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\Extra\ex" + CStr(ExtraScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/Extra/ex" + CStr(ExtraScroll.Value + 1) + ".png")
 
                 gn6.DrawImage(temp2, 0, 0, 96, 96)
                 excolorpreview.Image = img6
@@ -145,7 +145,7 @@ Partial Public Class Form1
                 'clothes
                 gn7.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\clothes\c" + CStr(ClothesScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/clothes/c" + CStr(ClothesScroll.Value + 1) + ".png")
 
                 gn7.DrawImage(temp2, 0, 0, 96, 96)
                 clocolorpreview.Image = img7
@@ -161,7 +161,7 @@ Partial Public Class Form1
                 'hat
                 gn8.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "\hat\hat" + CStr(hatScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/hat/hat" + CStr(hatScroll.Value + 1) + ".png")
 
                 gn8.DrawImage(temp2, 0, 0, 96, 96)
                 hatcolorpreview.Image = img8
@@ -178,7 +178,7 @@ Partial Public Class Form1
                 gn9.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
                 ' The base ignores any scroll value and always loads base1.png.
-                Dim temp2 As New Bitmap(resourcesPath + "Bases\base1.png")
+                Dim temp2 As New Bitmap(resourcesPath + "Bases/base1.png")
 
                 gn9.DrawImage(temp2, 0, 0, 96, 96)
                 basecolorpreview.Image = img9

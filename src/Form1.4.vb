@@ -18,7 +18,7 @@ Partial Public Class Form1
         basecolorpreview.Hide()
         gn.Clear(Color.Transparent)
         ' Scroll values start at 0 while file numbers start at 1, so value 0 loads hair1.png.
-        Dim pic As Bitmap = New Bitmap(resourcesPath & "\hair\hair" & (hairScroll.Value + 1) & ".png")
+        Dim pic As Bitmap = New Bitmap(resourcesPath & "/hair/hair" & (hairScroll.Value + 1) & ".png")
         gn.DrawImage(pic, 0, 0, 96, 96)
         hcolorPreview.Image = img
         ' This must be set before cmdColorize, because ColSw_TextChanged uses it to decide whether
@@ -39,7 +39,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn2.Clear(Color.Transparent)
-        Dim pic2 As Bitmap = New Bitmap(resourcesPath & "\brow\brow" & (BrowScroll.Value + 1) & ".png")
+        Dim pic2 As Bitmap = New Bitmap(resourcesPath & "/brow/brow" & (BrowScroll.Value + 1) & ".png")
         gn2.DrawImage(pic2, 0, 0, 96, 96)
         bcolorPreview.Image = img2
         ColSw.Text = 1
@@ -58,7 +58,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn3.Clear(Color.Transparent)
-        Dim pic3 As Bitmap = New Bitmap(resourcesPath & "\eyes\eye" & (EyeScroll.Value + 1) & ".png")
+        Dim pic3 As Bitmap = New Bitmap(resourcesPath & "/eyes/eye" & (EyeScroll.Value + 1) & ".png")
         gn3.DrawImage(pic3, 0, 0, 96, 96)
         ecolorpreview.Image = img3
         ColSw.Text = 2
@@ -76,7 +76,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn4.Clear(Color.Transparent)
-        Dim pic4 As Bitmap = New Bitmap(resourcesPath & "\nose\nose" & (NoseScroll.Value + 1) & ".png")
+        Dim pic4 As Bitmap = New Bitmap(resourcesPath & "/nose/nose" & (NoseScroll.Value + 1) & ".png")
         gn4.DrawImage(pic4, 0, 0, 96, 96)
         ncolorpreview.Image = img4
         ColSw.Text = 3
@@ -95,7 +95,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn5.Clear(Color.Transparent)
-        Dim pic5 As Bitmap = New Bitmap(resourcesPath & "\lips\lip" & (LipScroll.Value + 1) & ".png")
+        Dim pic5 As Bitmap = New Bitmap(resourcesPath & "/lips/lip" & (LipScroll.Value + 1) & ".png")
         gn5.DrawImage(pic5, 0, 0, 96, 96)
         lcolorpreview.Image = img5
         ColSw.Text = 4
@@ -113,7 +113,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn6.Clear(Color.Transparent)
-        Dim pic6 As Bitmap = New Bitmap(resourcesPath & "\Extra\ex" & (ExtraScroll.Value + 1) & ".png")
+        Dim pic6 As Bitmap = New Bitmap(resourcesPath & "/Extra/ex" & (ExtraScroll.Value + 1) & ".png")
         gn6.DrawImage(pic6, 0, 0, 96, 96)
         excolorpreview.Image = img6
         ColSw.Text = 5
@@ -131,7 +131,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         basecolorpreview.Hide()
         gn7.Clear(Color.Transparent)
-        Dim pic7 As Bitmap = New Bitmap(resourcesPath & "\clothes\c" & (ClothesScroll.Value + 1) & ".png")
+        Dim pic7 As Bitmap = New Bitmap(resourcesPath & "/clothes/c" & (ClothesScroll.Value + 1) & ".png")
         gn7.DrawImage(pic7, 0, 0, 96, 96)
         clocolorpreview.Image = img7
         ColSw.Text = 6
@@ -166,7 +166,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BrowScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowScroll.ValueChanged
         gn2.Clear(Color.Transparent)
-        Dim pic2 As Bitmap = New Bitmap(resourcesPath & "\brow\brow" & (BrowScroll.Value + 1) & ".png")
+        Dim pic2 As Bitmap = New Bitmap(resourcesPath & "/brow/brow" & (BrowScroll.Value + 1) & ".png")
         gn2.DrawImage(pic2, 0, 0, 96, 96)
         bcolorPreview.Image = _Brow
         cmdprev.PerformClick()
@@ -182,7 +182,7 @@ Partial Public Class Form1
 
     Private Sub NoseScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoseScroll.ValueChanged
         gn4.Clear(Color.Transparent)
-        Dim pic4 As Bitmap = New Bitmap(resourcesPath & "\nose\nose" & (NoseScroll.Value + 1) & ".png")
+        Dim pic4 As Bitmap = New Bitmap(resourcesPath & "/nose/nose" & (NoseScroll.Value + 1) & ".png")
         gn4.DrawImage(pic4, 0, 0, 96, 96)
         ncolorpreview.Image = _Nose
         cmdprev.PerformClick()
@@ -191,7 +191,7 @@ Partial Public Class Form1
 
     Private Sub LipScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LipScroll.ValueChanged
         gn5.Clear(Color.Transparent)
-        Dim pic5 As Bitmap = New Bitmap(resourcesPath & "\lips\lip" & (LipScroll.Value + 1) & ".png")
+        Dim pic5 As Bitmap = New Bitmap(resourcesPath & "/lips/lip" & (LipScroll.Value + 1) & ".png")
         gn5.DrawImage(pic5, 0, 0, 96, 96)
         lcolorpreview.Image = _Lips
         cmdprev.PerformClick()
@@ -200,7 +200,7 @@ Partial Public Class Form1
 
     Private Sub ExtraScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraScroll.ValueChanged
         gn6.Clear(Color.Transparent)
-        Dim pic6 As Bitmap = New Bitmap(resourcesPath & "\Extra\ex" & (ExtraScroll.Value + 1) & ".png")
+        Dim pic6 As Bitmap = New Bitmap(resourcesPath & "/Extra/ex" & (ExtraScroll.Value + 1) & ".png")
         gn6.DrawImage(pic6, 0, 0, 96, 96)
         excolorpreview.Image = _Extra
         cmdprev.PerformClick()
@@ -208,7 +208,7 @@ Partial Public Class Form1
 
     Private Sub ClothesScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClothesScroll.ValueChanged
         gn7.Clear(Color.Transparent)
-        Dim pic7 As Bitmap = New Bitmap(resourcesPath & "\clothes\c" & (ClothesScroll.Value + 1) & ".png")
+        Dim pic7 As Bitmap = New Bitmap(resourcesPath & "/clothes/c" & (ClothesScroll.Value + 1) & ".png")
         gn7.DrawImage(pic7, 0, 0, 96, 96)
         clocolorpreview.Image = _Clothes
         cmdprev.PerformClick()
@@ -225,7 +225,7 @@ Partial Public Class Form1
         clocolorpreview.Hide()
         basecolorpreview.Hide()
         gn8.Clear(Color.Transparent)
-        Dim pic8 As Bitmap = New Bitmap(resourcesPath & "\hat\hat" & (hatScroll.Value + 1) & ".png")
+        Dim pic8 As Bitmap = New Bitmap(resourcesPath & "/hat/hat" & (hatScroll.Value + 1) & ".png")
         gn8.DrawImage(pic8, 0, 0, 96, 96)
         hatcolorpreview.Image = img8
         ColSw.Text = 7
@@ -244,7 +244,7 @@ Partial Public Class Form1
         hatcolorpreview.Hide()
         gn9.Clear(Color.Transparent)
         ' The base always uses base1.png; no scroll value is involved.
-        Dim pic9 As Bitmap = New Bitmap(resourcesPath & "Bases\base1.png")
+        Dim pic9 As Bitmap = New Bitmap(resourcesPath & "Bases/base1.png")
         gn9.DrawImage(pic9, 0, 0, 96, 96)
         basecolorpreview.Image = img9
         ColSw.Text = 8

@@ -132,7 +132,7 @@ Partial Class Form1
     Private gn8 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(_Hat)
     Private gn9 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(_Face)
     Private gna As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(_Hair)
-    Private resourcesPath As String = System.Windows.Forms.Application.StartupPath & "\res\"
+    Private resourcesPath As String = System.Windows.Forms.Application.StartupPath & "/res/"
     Private img As System.Drawing.Image = _Hair
     Private img2 As System.Drawing.Image = _Brow
     Private img3 As System.Drawing.Image = _Eyes

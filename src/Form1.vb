@@ -5,14 +5,14 @@ Partial Class Form1
 
     Public Sub countall()
         On Error GoTo herror
-        Dim hair As String = resourcesPath & "\hair"
-        Dim brow As String = resourcesPath & "\brow"
-        Dim eye As String = resourcesPath & "\eyes"
-        Dim nose As String = resourcesPath & "\nose"
-        Dim lips As String = resourcesPath & "\lips"
-        Dim extras As String = resourcesPath & "\Extra"
-        Dim clothes As String = resourcesPath & "\clothes"
-        Dim hat As String = resourcesPath & "\hat"
+        Dim hair As String = resourcesPath & "/hair"
+        Dim brow As String = resourcesPath & "/brow"
+        Dim eye As String = resourcesPath & "/eyes"
+        Dim nose As String = resourcesPath & "/nose"
+        Dim lips As String = resourcesPath & "/lips"
+        Dim extras As String = resourcesPath & "/Extra"
+        Dim clothes As String = resourcesPath & "/clothes"
+        Dim hat As String = resourcesPath & "/hat"
         haircount = IO.Directory.GetFiles(hair).Length
         ' Maximum is the file count minus one because the pick is zero-based and the file name
         ' adds one back. For example, 5 hair files give values 0 to 4, which map to hair1.png to
@@ -95,7 +95,7 @@ Behaviour:
         ' A ColSw value of exactly 8 draws img9 as the base. Any other value draws the stock
         ' base1.png.
         If Val(ColSw.Text) <> 8 Then
-            _Srcbase = New Bitmap(resourcesPath & "Bases\base1.png")
+            _Srcbase = New Bitmap(resourcesPath & "Bases/base1.png")
             g.DrawImage(_Srcbase, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
@@ -182,7 +182,7 @@ Behaviour:
     ''' </summary>
     Private Sub SkinBaseRoll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkinBaseRoll.ValueChanged
         gn9.Clear(Color.Transparent)
-        Dim _Hcolor As New Bitmap(resourcesPath & "Bases\base1.png")
+        Dim _Hcolor As New Bitmap(resourcesPath & "Bases/base1.png")
         gn9.DrawImage(_Hcolor, 0, 0, 96, 96)
         basecolorpreview.Image = _Face
         cmdprev.PerformClick()
@@ -192,7 +192,7 @@ Behaviour:
         gn.Clear(Color.Transparent)
         ' The file name is the scroll value plus one. For example, value 0 loads hair1.png, so the
         ' hair folder must hold hair1 to haircount with no gaps.
-        Dim __Hair As New Bitmap(resourcesPath & "\hair\" & "hair" & hairScroll.Value + 1 & ".png")
+        Dim __Hair As New Bitmap(resourcesPath & "/hair/" & "hair" & hairScroll.Value + 1 & ".png")
         gn.DrawImage(__Hair, 0, 0, 96, 96)
         hcolorPreview.Image = _Hair
         cmdprev.PerformClick()
@@ -201,7 +201,7 @@ Behaviour:
     Private Sub EyeScroll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EyeScroll.ValueChanged
         gn3.Clear(Color.Transparent)
         ' The eye file is eye plus the value plus one. For example, value 2 loads eye3.png.
-        Dim _Eye As New Bitmap(resourcesPath & "\eyes\" & "eye" & EyeScroll.Value + 1 & ".png")
+        Dim _Eye As New Bitmap(resourcesPath & "/eyes/" & "eye" & EyeScroll.Value + 1 & ".png")
         gn3.DrawImage(_Eye, 0, 0, 96, 96)
         ecolorpreview.Image = _Eyes
         cmdprev.PerformClick()

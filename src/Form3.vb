@@ -14,7 +14,7 @@ Public Class Form3
     ''' <summary>
     ''' Paths are built from the executable's folder, not the working directory.
     ''' </summary>
-    Dim resourcesPath As String = Application.StartupPath & "\res\"
+    Dim resourcesPath As String = Application.StartupPath & "/res/"
     Dim img As Image = Result
 
     Dim bm As New Bitmap(96, 96)
@@ -315,7 +315,7 @@ Public Class Form3
         ' The file number is one more than the hair slider value, so value 0 loads
         ' res\Bases\hair1.png. A missing file makes the Bitmap constructor throw. This local bm
         ' hides the field of the same name.
-        Dim bm As New Bitmap(resourcesPath & "Bases\hair" & Form1.hairScroll.Value + 1 & ".png")
+        Dim bm As New Bitmap(resourcesPath & "Bases/hair" & Form1.hairScroll.Value + 1 & ".png")
 
         g.DrawImage(bm, 0, 0, 96, 96)
 

@@ -22,7 +22,7 @@ Public Class Form6
     Dim gn7 As Graphics = Graphics.FromImage(_Clothes)
     Dim gn8 As Graphics = Graphics.FromImage(_Hat)
     Dim gn9 As Graphics = Graphics.FromImage(_Face)
-    Dim resourcesPath As String = Application.StartupPath & "\res\"
+    Dim resourcesPath As String = Application.StartupPath & "/res/"
     Dim img As Image = _Hair
     Dim img2 As Image = _Brow
     Dim img3 As Image = _Eyes
@@ -48,7 +48,7 @@ Public Class Form6
         ' into _Hair.
         gna.Clear(Color.Transparent)
         ' + binds tighter than &, so a scroll value of 0 loads hair1.png.
-        Dim B As New Bitmap(resourcesPath & "\hair\hair" & Form1.hairScroll.Value + 1 & ".png")
+        Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         ' The offset changes only after this draw, so each click uses the value left by the
         ' previous one. The first click draws at 0,0.
         gna.DrawImage(B, px, py, 96, 96)
@@ -65,7 +65,7 @@ Public Class Form6
         Dim Result As New Bitmap(96, 96)
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
-        Dim B As New Bitmap(resourcesPath & "\hair\hair" & Form1.hairScroll.Value + 1 & ".png")
+        Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
         px = px + 1
@@ -75,7 +75,7 @@ Public Class Form6
         Dim Result As New Bitmap(96, 96)
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
-        Dim B As New Bitmap(resourcesPath & "\hair\hair" & Form1.hairScroll.Value + 1 & ".png")
+        Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
         px = px - 1
@@ -85,7 +85,7 @@ Public Class Form6
         Dim Result As New Bitmap(96, 96)
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
-        Dim B As New Bitmap(resourcesPath & "\hair\hair" & Form1.hairScroll.Value + 1 & ".png")
+        Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
         py = py + 1
