@@ -140,9 +140,9 @@ Partial Public Class Form1
 
         ' Seeds Rnd from the system timer, so the interval changes between runs.
         Randomize()
-        ' Int(10 * Rnd()) gives 0 to 9, so the interval is a multiple of 7 from 0 to 63 ms. For
-        ' example, Rnd() = 0.55 gives 5 * 7 = 35.
-        Dim iValue As Integer = CInt(Int(10 * Rnd()))
+        ' Int(9 * Rnd()) + 1 gives 1 to 9, so the interval is a multiple of 7 from 7 to 63 ms; a
+        ' Timer refuses 0. For example, Rnd() = 0.55 gives 5 * 7 = 35.
+        Dim iValue As Integer = CInt(Int(9 * Rnd())) + 1
         iValue = iValue * 7
         TimerRun.Interval = iValue
         loadPanel.Left = 1

@@ -113,7 +113,7 @@ Partial Public Class Form1
 
                 gn5.Clear(Color.Transparent)
                 Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/lip/lip" + CStr(LipScroll.Value + 1) + ".png")
+                Dim temp2 As New Bitmap(resourcesPath + "/lips/lip" + CStr(LipScroll.Value + 1) + ".png")
 
                 gn5.DrawImage(temp2, 0, 0, 96, 96)
                 lcolorpreview.Image = img5

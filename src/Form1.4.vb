@@ -358,7 +358,7 @@ Partial Public Class Form1
     Private Sub cmdDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDesign.Click
         Form5.Show()
         Form5.Focus()
-        Form5.PictureBox1.Image = hcolorPreview.Image
+        Form5.PictureBox1.Image = New Bitmap(hcolorPreview.Image)
     End Sub
 
     Private Sub loadPanel_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles loadPanel.Paint
