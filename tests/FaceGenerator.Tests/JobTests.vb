@@ -263,7 +263,7 @@ Public Class JobTests
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FaceGenerator.exe")
         Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Dim window = ""
-            Using search = Process.Start(New ProcessStartInfo("xdotool", "search --sync --name ""Faceset Generator""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Using search = Process.Start(New ProcessStartInfo("timeout", "30 xdotool search --sync --name ""Faceset Generator""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 window = search.StandardOutput.ReadLine()
             End Using
             ' Quit is Button2 at (219, 380) in Panel2 at (189, 12); the loading panel covers it at first.
@@ -272,7 +272,9 @@ Public Class JobTests
                 Process.Start("xdotool", "mousemove --window " & window & " 430 400 click 1").WaitForExit()
                 program.WaitForExit(1000)
             Next
-            Assert.True(program.HasExited)
+            Dim ended = program.HasExited
+            If Not ended Then program.Kill()
+            Assert.True(ended)
         End Using
     End Sub
 
