@@ -79,8 +79,7 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
-    ''' Answers the next file dialog (Mono shows it as a form in Application.OpenForms) with a path,
-    ''' or cancels it when path is Nothing.
+    ''' Answers the next file dialog (Mono shows it as a form in Application.OpenForms) with a path.
     ''' </summary>
     Protected Shared Sub Answer(path As String)
         Dim t As New Timer With {.Interval = 50}
@@ -89,8 +88,8 @@ Public MustInherit Class FormTest
                 Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
                 If d Is Nothing Then Return
                 t.Stop()
-                If path IsNot Nothing Then d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                d.Controls.OfType(Of Button)().First(Function(b) If(path Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
+                d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
             End Sub
         t.Start()
     End Sub
