@@ -41,7 +41,6 @@ herror:
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo HERROR
-        gn.Clear(Color.Transparent)
         Randomize()
         ' Rnd returns values in [0, 1), so each pick falls in 0 to Maximum - 1. For example,
         ' Maximum 9 gives picks 0 through 8.

@@ -70,17 +70,21 @@ Public Class JobTests
             Art(part & "2", Color.Transparent, Full)
             Art(part & "3", Color.Transparent, Full)
         Next
-        For n = 1 To 3
-            Art("hair/hair" & n, Color.FromArgb(n * 60, 0, 0), Full)
-        Next
+        ' Two hair files: Maximum 1, so every pick is hair1. The first click moves the bar from 1 to 0,
+        ' the second picks the same value again, and the hair must stay drawn both times.
+        Art("hair/hair1", Color.Red, Full)
+        Art("hair/hair2", Color.Blue, Full)
         Dim main = Launch()
-        main.lblNotice.Text = ""
-        main.Button1.PerformClick()
-        Assert.Equal("Randomized!", main.lblNotice.Text)
-        For Each bar In {main.hairScroll, main.BrowScroll, main.EyeScroll, main.NoseScroll, main.LipScroll, main.ExtraScroll, main.ClothesScroll, main.hatScroll}
-            Assert.InRange(bar.Value, 0, bar.Maximum - 1)
+        main.hairScroll.Value = 1
+        For click = 1 To 2
+            main.lblNotice.Text = ""
+            main.Button1.PerformClick()
+            Assert.Equal("Randomized!", main.lblNotice.Text)
+            For Each bar In {main.hairScroll, main.BrowScroll, main.EyeScroll, main.NoseScroll, main.LipScroll, main.ExtraScroll, main.ClothesScroll, main.hatScroll}
+                Assert.InRange(bar.Value, 0, bar.Maximum - 1)
+            Next
+            SameColor(Color.Red, Px(main.PictureBox1.Image, 48, 48))
         Next
-        SameColor(Color.FromArgb((main.hairScroll.Value + 1) * 60, 0, 0), Px(main.PictureBox1.Image, 48, 48))
     End Sub
 
     <Fact>
