@@ -13,7 +13,7 @@ Public Class JobTests
         For n = 1 To 3
             Art("hair/hair" & n, Color.FromArgb(n * 60, 0, 0), New Rectangle(0, 0, 96, 20))
         Next
-        Art("eyes/eye2", Color.Green, Full)
+        Art("eyes/eye2", Color.Transparent, Full)
         Dim main = Launch()
         Assert.Equal("Done", main.lblDisplay.Text)
         Assert.Equal(2, main.hairScroll.Maximum)
@@ -89,7 +89,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub BackgroundAndFrontLayer_DrawUnderAndOverTheFace()
-        Art("hair/hair1", Color.Blue, New Rectangle(0, 40, 96, 20))
+        Art("Bases/base1", Color.Blue, New Rectangle(0, 40, 96, 20))
         Dim bg = Art(Path.Combine(Res, "bg.png"), Color.Green, Full)
         Dim front = Art(Path.Combine(Res, "front.png"), Color.Red, New Rectangle(0, 0, 96, 50))
         Dim main = Launch()
