@@ -145,13 +145,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Only hair (index 0) may be customized. Text is compared with 0 through numeric conversion,
-    ''' so ColSw must always hold a number. Leaving hair disables both controls, but returning to
-    ''' hair re-enables only the checkbox; cmdDesign is enabled again only when the checkbox
-    ''' changes.
+    ''' so ColSw must always hold a number. Leaving hair disables both controls; returning to hair
+    ''' re-enables the checkbox, and cmdDesign as the checkbox stands.
     ''' </summary>
     Private Sub ColSw_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColSw.TextChanged
         If ColSw.Text = 0 Then
             chkCustumize.Enabled = True
+            cmdDesign.Enabled = chkCustumize.Checked
         Else
             chkCustumize.Enabled = False
             cmdDesign.Enabled = False
@@ -280,14 +280,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only an empty FileName counts as no choice, and the DialogResult in loader is not checked.
-    ''' OpenFile is shared with SetFront and keeps its last FileName, so cancelling after an earlier
-    ''' pick applies that earlier path here.
+    ''' Only an OK answer sets the background. OpenFile is shared with SetFront and keeps its last
+    ''' FileName, so the FileName alone cannot tell a cancelled dialog.
     ''' </summary>
     Private Sub cmdSetBG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetBG.Click
         Dim loader As DialogResult
         loader = OpenFile.ShowDialog()
-        If OpenFile.FileName = "" Then
+        If loader <> DialogResult.OK Then
         Else
             bgloc = OpenFile.FileName
             cmdprev.PerformClick()
@@ -298,7 +297,7 @@ Partial Public Class Form1
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetFront.Click
         Dim loader As DialogResult
         loader = OpenFile.ShowDialog()
-        If OpenFile.FileName = "" Then
+        If loader <> DialogResult.OK Then
         Else
             frontloc = OpenFile.FileName
             cmdprev.PerformClick()
@@ -390,43 +389,39 @@ Partial Public Class Form1
 
     Private Sub AS_BMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AS_BMP.Click
         ' On Error sends any failure to exitsub, and a normal save also falls through to it with
-        ' Err.Number 0. Number 5 is what an ArgumentException maps to, which Save raises for an
-        ' empty file name, as when the dialog is cancelled before any name was chosen. Any other
-        ' error ends the method with no message.
+        ' Err.Number 0. A failure is shown in lblNotice; a cancelled dialog saves nothing.
         On Error GoTo exitsub
 
-        ' DefaultExt is only appended when the user types a name without an extension. Save with a
-        ' file name alone picks the encoder from the bitmap's own format, not from the extension.
+        ' DefaultExt is only appended when the user types a name without an extension. Save is given
+        ' the format, as a file name alone would pick the bitmap's own format (PNG) whatever the
+        ' extension.
         Savefile.DefaultExt = "bmp"
-        Savefile.ShowDialog()
-        Result.Save(Savefile.FileName)
+        If Savefile.ShowDialog() = DialogResult.OK Then Result.Save(Savefile.FileName, Imaging.ImageFormat.Bmp) Else lblNotice.Text = "Cancelled!"
 
 exitsub:
-        If Err.Number = 5 Then
-            lblNotice.Text = "Cancelled!"
+        If Err.Number <> 0 Then
+            lblNotice.Text = "Not saved! " & Err.Description
         End If
     End Sub
 
     Private Sub AS_JPG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AS_JPG.Click
         On Error GoTo exitsub
         Savefile.DefaultExt = "jpg"
-        Savefile.ShowDialog()
-        Result.Save(Savefile.FileName)
+        If Savefile.ShowDialog() = DialogResult.OK Then Result.Save(Savefile.FileName, Imaging.ImageFormat.Jpeg) Else lblNotice.Text = "Cancelled!"
 exitsub:
-        If Err.Number = 5 Then
-            lblNotice.Text = "Cancelled!"
+        If Err.Number <> 0 Then
+            lblNotice.Text = "Not saved! " & Err.Description
         End If
     End Sub
 
     Private Sub AS_PNG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AS_PNG.Click
         On Error GoTo exitsub
         Savefile.DefaultExt = "png"
-        Savefile.ShowDialog()
-        Result.Save(Savefile.FileName)
+        If Savefile.ShowDialog() = DialogResult.OK Then Result.Save(Savefile.FileName) Else lblNotice.Text = "Cancelled!"
 
 exitsub:
-        If Err.Number = 5 Then
-            lblNotice.Text = "Cancelled!"
+        If Err.Number <> 0 Then
+            lblNotice.Text = "Not saved! " & Err.Description
         End If
 
     End Sub

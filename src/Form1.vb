@@ -42,23 +42,23 @@ herror:
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo HERROR
         Randomize()
-        ' Rnd returns values in [0, 1), so each pick falls in 0 to Maximum - 1. For example,
-        ' Maximum 9 gives picks 0 through 8.
-        Dim rhairval As Integer = Int(hairScroll.Maximum * Rnd())
+        ' Rnd returns values in [0, 1), so each pick falls in 0 to Maximum, the values the bar
+        ' itself reaches. For example, Maximum 9 gives picks 0 through 9.
+        Dim rhairval As Integer = Int((hairScroll.Maximum + 1) * Rnd())
         hairScroll.Value = rhairval
-        Dim rbrowval As Integer = Int(BrowScroll.Maximum * Rnd())
+        Dim rbrowval As Integer = Int((BrowScroll.Maximum + 1) * Rnd())
         BrowScroll.Value = rbrowval
-        Dim reyeval As Integer = Int(EyeScroll.Maximum * Rnd())
+        Dim reyeval As Integer = Int((EyeScroll.Maximum + 1) * Rnd())
         EyeScroll.Value = reyeval
-        Dim rnoseval As Integer = Int(NoseScroll.Maximum * Rnd())
+        Dim rnoseval As Integer = Int((NoseScroll.Maximum + 1) * Rnd())
         NoseScroll.Value = rnoseval
-        Dim rlipval As Integer = Int(LipScroll.Maximum * Rnd())
+        Dim rlipval As Integer = Int((LipScroll.Maximum + 1) * Rnd())
         LipScroll.Value = rlipval
-        Dim rextraval As Integer = Int(ExtraScroll.Maximum * Rnd())
+        Dim rextraval As Integer = Int((ExtraScroll.Maximum + 1) * Rnd())
         ExtraScroll.Value = rextraval
-        Dim rclotheval As Integer = Int(ClothesScroll.Maximum * Rnd())
+        Dim rclotheval As Integer = Int((ClothesScroll.Maximum + 1) * Rnd())
         ClothesScroll.Value = rclotheval
-        Dim rhatVal As Integer = Int(hatScroll.Maximum * Rnd())
+        Dim rhatVal As Integer = Int((hatScroll.Maximum + 1) * Rnd())
         hatScroll.Value = rhatVal
 
 

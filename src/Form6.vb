@@ -49,12 +49,11 @@ Public Class Form6
         gna.Clear(Color.Transparent)
         ' + binds tighter than &, so a scroll value of 0 loads hair1.png.
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
-        ' The offset changes only after this draw, so each click uses the value left by the
-        ' previous one. The first click draws at 0,0.
+        ' The offset changes before the draw, so each click shows its own move. Y grows downward
+        ' in GDI+, so moving up subtracts.
+        py = py - 1
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
-        ' Y grows downward in GDI+, so moving up subtracts.
-        py = py - 1
     End Sub
 
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -66,9 +65,9 @@ Public Class Form6
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
+        px = px + 1
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
-        px = px + 1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -76,9 +75,9 @@ Public Class Form6
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
+        px = px - 1
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
-        px = px - 1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -86,8 +85,8 @@ Public Class Form6
         Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
+        py = py + 1
         gna.DrawImage(B, px, py, 96, 96)
         Form1.hcolorPreview.Image = _Hair
-        py = py + 1
     End Sub
 End Class

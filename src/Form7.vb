@@ -147,15 +147,15 @@ Public Class Form7
     ''' currently shows.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Render.Click
-        ' Any error from the dialog or the save jumps to es. The handler then returns without
-        ' reporting it.
+        ' Any error from the dialog or the save jumps to es, which reports it.
         On Error GoTo es
         Savefile.DefaultExt = "png"
         If Savefile.ShowDialog() = DialogResult.OK Then
             image1.Save(Savefile.FileName)
         End If
 es:
-        If Err.Number = 5 Then
+        If Err.Number <> 0 Then
+            MsgBox(CStr(Err.Number) & " " & Err.Description)
         End If
     End Sub
 

@@ -79,17 +79,37 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
-    ''' Answers the next file dialog (Mono shows it as a form in Application.OpenForms) with a path.
+    ''' Answers the next file dialog (Mono shows it as a form in Application.OpenForms) with a path,
+    ''' or cancels it when path is Nothing.
     ''' </summary>
     Protected Shared Sub Answer(path As String)
+        OnNext("DialogForm",
+            Sub(d)
+                If path IsNot Nothing Then d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                d.Controls.OfType(Of Button)().First(Function(b) If(path Is Nothing, b.Text = "Cancel", b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Closes the next message box (Mono's MessageBoxForm); the function tells whether one came.</summary>
+    Protected Shared Function CloseMessage() As Func(Of Boolean)
+        Dim seen = False
+        OnNext("MessageBoxForm",
+            Sub(m)
+                seen = True
+                m.Close()
+            End Sub)
+        Return Function() seen
+    End Function
+
+    ''' <summary>Runs act on the next open form of the given type, once the modal loop shows it.</summary>
+    Private Shared Sub OnNext(typeName As String, act As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
-                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
-                If d Is Nothing Then Return
+                Dim found = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName)
+                If found Is Nothing Then Return
                 t.Stop()
-                d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                act(found)
             End Sub
         t.Start()
     End Sub

@@ -65,26 +65,29 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Randomize_PicksBelowMaximumAndRedraws()
+    Public Sub Randomize_PicksUpToMaximumAndRedraws()
         For Each part In {"brow/brow", "eyes/eye", "nose/nose", "lips/lip", "Extra/ex", "clothes/c", "hat/hat"}
             Art(part & "2", Color.Transparent, Full)
             Art(part & "3", Color.Transparent, Full)
         Next
-        ' Two hair files: Maximum 1, so every pick is hair1. The first click moves the bar from 1 to 0,
-        ' the second picks the same value again, and the hair must stay drawn both times.
-        Art("hair/hair1", Color.Red, Full)
-        Art("hair/hair2", Color.Blue, Full)
+        ' Two hair files: over 40 clicks the last one (value = Maximum) must come up, and a click that
+        ' picks the hair already shown must leave it drawn.
+        Dim hairs = {Color.Red, Color.Blue}
+        Art("hair/hair1", hairs(0), Full)
+        Art("hair/hair2", hairs(1), Full)
         Dim main = Launch()
-        main.hairScroll.Value = 1
-        For click = 1 To 2
+        Dim picked As New HashSet(Of Integer)
+        For click = 1 To 40
             main.lblNotice.Text = ""
             main.Button1.PerformClick()
             Assert.Equal("Randomized!", main.lblNotice.Text)
             For Each bar In {main.hairScroll, main.BrowScroll, main.EyeScroll, main.NoseScroll, main.LipScroll, main.ExtraScroll, main.ClothesScroll, main.hatScroll}
-                Assert.InRange(bar.Value, 0, bar.Maximum - 1)
+                Assert.InRange(bar.Value, 0, bar.Maximum)
             Next
-            SameColor(Color.Red, Px(main.PictureBox1.Image, 48, 48))
+            picked.Add(main.hairScroll.Value)
+            SameColor(hairs(main.hairScroll.Value), Px(main.PictureBox1.Image, 48, 48))
         Next
+        Assert.Contains(1, picked)
     End Sub
 
     <Fact>
@@ -101,6 +104,10 @@ Public Class JobTests
         main.SetFront.PerformClick()
         SameColor(Color.Red, Px(main.PictureBox1.Image, 48, 45))
         SameColor(Color.Blue, Px(main.PictureBox1.Image, 48, 55))
+        SameColor(Color.Green, Px(main.PictureBox1.Image, 48, 80))
+        ' Cancelling the dialog keeps the background, though the dialog still holds the front's name.
+        Answer(Nothing)
+        main.cmdSetBG.PerformClick()
         SameColor(Color.Green, Px(main.PictureBox1.Image, 48, 80))
     End Sub
 
@@ -193,7 +200,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub SaveImage_WritesTheComposite()
+    Public Sub SaveImage_WritesTheCompositeInTheChosenFormat()
         Art("Bases/base1", Color.Blue, Full)
         Dim main = Launch()
         main.Button3.PerformClick()
@@ -204,6 +211,24 @@ Public Class JobTests
         Using saved As New Bitmap(file)
             SameColor(Color.Blue, saved.GetPixel(48, 48))
         End Using
+        For Each choice In {New With {.Button = main.AS_BMP, .Name = "face.bmp", .Kind = Imaging.ImageFormat.Bmp},
+                            New With {.Button = main.AS_JPG, .Name = "face.jpg", .Kind = Imaging.ImageFormat.Jpeg}}
+            Answer(Path.Combine(Res, choice.Name))
+            choice.Button.PerformClick()
+            Using saved As Image = Image.FromFile(Path.Combine(Res, choice.Name))
+                Assert.Equal(choice.Kind.Guid, saved.RawFormat.Guid)
+            End Using
+        Next
+        ' A cancelled dialog writes nothing, though it still holds the last file name.
+        System.IO.File.Delete(Path.Combine(Res, "face.jpg"))
+        Answer(Nothing)
+        main.AS_JPG.PerformClick()
+        Assert.False(System.IO.File.Exists(Path.Combine(Res, "face.jpg")))
+        Assert.Equal("Cancelled!", main.lblNotice.Text)
+        ' A save that fails says so.
+        Answer("/proc/face.png")
+        main.AS_PNG.PerformClick()
+        Assert.StartsWith("Not saved!", main.lblNotice.Text)
         main.Button13.PerformClick()
         Assert.False(main.Save_Panel.Visible)
     End Sub
@@ -244,6 +269,11 @@ Public Class JobTests
         Using saved As New Bitmap(cleared)
             Assert.Equal(0, saved.GetPixel(192 + 48, 96 + 48).A)
         End Using
+        ' A render that cannot be written says so.
+        Dim told = CloseMessage()
+        Answer("/proc/sheet.png")
+        sheet.btn_Render.PerformClick()
+        Assert.True(told())
         sheet.Button3.PerformClick()
         Assert.False(sheet.Visible)
     End Sub

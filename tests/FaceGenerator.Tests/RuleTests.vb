@@ -29,4 +29,19 @@ Public Class RuleTests
             If n < 8 Then Assert.Equal(0, Px(sheet.render_preview.Image, (n Mod 4) * 96 + 48, (n \ 4) * 96 + 48).A)
         Next
     End Sub
+
+    ''' <summary>Realign's move buttons shift the hair one pixel on each click, the first one included.</summary>
+    <Fact>
+    Public Sub Realign_EachClickMovesTheHair()
+        Art("hair/hair1", Color.Red, New Rectangle(40, 40, 10, 10))
+        Dim main = Launch()
+        Dim realign = F.Form6
+        realign.Show()
+        realign.Button1.PerformClick()
+        SameColor(Color.Red, Px(main.hcolorPreview.Image, 45, 39))
+        Assert.Equal(0, Px(main.hcolorPreview.Image, 45, 49).A)
+        realign.Button4.PerformClick()
+        SameColor(Color.Red, Px(main.hcolorPreview.Image, 50, 39))
+        Assert.Equal(0, Px(main.hcolorPreview.Image, 40, 39).A)
+    End Sub
 End Class
