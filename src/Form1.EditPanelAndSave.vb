@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' hair file at 96 by 96, sets ColSw to 0 and opens Panel4 through cmdColorize. Every Edit
     ''' handler below repeats this pattern with its own part and index.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hairEdit.Click
+    Private Sub hairEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hairEdit.Click
         hcolorPreview.Show()
         bcolorPreview.Hide()
         ecolorpreview.Hide()
@@ -257,22 +257,18 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' 718 is the width that shows Panel4, and 538 is the width Button9_Click_1 restores. Keep both
+    ''' 718 is the width that shows Panel4, and 538 is the width Button9_Click restores. Keep both
     ''' widths in step with the designer layout.
     ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdColorize.Click
+    Private Sub cmdColorize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdColorize.Click
         Me.Width = 718
         Panel4.Visible = True
 
     End Sub
 
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.Width = 538
         Panel4.Visible = False
-    End Sub
-
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
     End Sub
 
     Private Sub BaseEdit_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BaseEdit.MouseHover
@@ -294,7 +290,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetFront.Click
+    Private Sub SetFront_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetFront.Click
         Dim loader As DialogResult
         loader = OpenFile.ShowDialog()
         If loader <> DialogResult.OK Then
@@ -308,7 +304,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Recounts the part files on demand, with the same call the startup timer makes at tick 1.
     ''' </summary>
-    Private Sub Button6_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         countall()
     End Sub
 
@@ -375,7 +371,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' cmdDesign follows the checkbox, and the checkbox itself is enabled only while ColSw is 0.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCustumize.CheckedChanged
+    Private Sub chkCustumize_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCustumize.CheckedChanged
         If chkCustumize.Checked = True Then
             cmdDesign.Enabled = True
         Else
@@ -383,7 +379,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Form6.Show()
     End Sub
 

@@ -198,7 +198,7 @@ ErrX:
         Form3.Focus()
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRMAP.Click
+    Private Sub cmdRMAP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRMAP.Click
         recolor()
     End Sub
 
@@ -206,7 +206,7 @@ ErrX:
 
     End Sub
 
-    Private Sub colorPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hcolorPreview.Click
+    Private Sub hcolorPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hcolorPreview.Click
 
     End Sub
 

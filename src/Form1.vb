@@ -39,7 +39,7 @@ herror:
             MsgBox(Err.Number)
         End If
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo HERROR
         Randomize()
         ' Rnd returns values in [0, 1), so each pick falls in 0 to Maximum, the values the bar
@@ -71,7 +71,7 @@ herror:
 HERROR:
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprev.Click
+    Private Sub cmdprev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprev.Click
         ' Layers are drawn in this order, each over the last and scaled to 96x96: background,
         ' base, hair, lips, nose, eyes, brows, extras, clothes, hat, front. Moving a block changes
         ' which part covers which.
@@ -213,7 +213,7 @@ Behaviour:
         cmdprev.PerformClick()
     End Sub
 
-    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles LipScroll.Scroll
+    Private Sub LipScroll_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles LipScroll.Scroll
         cmdprev.PerformClick()
     End Sub
 
@@ -232,7 +232,7 @@ Behaviour:
     ''' <summary>
     ''' End stops the application at once, and form closing events do not run.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         End
     End Sub
 

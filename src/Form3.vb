@@ -80,11 +80,11 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cY_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccG.Scroll
+    Private Sub ccG_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccG.Scroll
 
     End Sub
 
-    Private Sub cY_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccG.ValueChanged
+    Private Sub ccG_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccG.ValueChanged
 
         ' Intensity sliders keep the default Maximum of 10, so every step has a case and the box
         ' never exceeds 1.
@@ -121,15 +121,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cB_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    Private Sub cB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    Private Sub cq1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccR.ValueChanged
+    Private Sub ccR_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccR.ValueChanged
 
         Select Case ccR.Value
             Case 0
@@ -165,7 +157,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cq2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cG.ValueChanged
+    Private Sub cG_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cG.ValueChanged
 
         ' Like red, green reaches 12, so steps 11 and 12 give 2 and 3.
         Select Case cG.Value
@@ -205,7 +197,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cc3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ccB.ValueChanged
+    Private Sub ccB_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ccB.ValueChanged
 
         Select Case ccB.Value
             Case 0
@@ -249,7 +241,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cw3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cB.ValueChanged
+    Private Sub cB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cB.ValueChanged
 
         ' Like red, blue reaches 12, so steps 11 and 12 give 2 and 3.
         Select Case cB.Value
@@ -288,7 +280,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
 
         ' With ControlBox off the title bar has no close button, so this is the dialog's visible
         ' way out.
@@ -432,12 +424,12 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cA_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cAR.Scroll
+    Private Sub cAR_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cAR.Scroll
 
 
     End Sub
 
-    Private Sub cA_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cAR.ValueChanged
+    Private Sub cAR_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cAR.ValueChanged
         ' Alpha sliders keep the default Maximum of 10, so values stay between 0 and 1.
         Select Case cAR.Value
             Case 0
@@ -584,7 +576,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub cB_Scroll_1(sender As Object, e As EventArgs) Handles cB.Scroll
+    Private Sub cB_Scroll(sender As Object, e As EventArgs) Handles cB.Scroll
 
     End Sub
 

@@ -143,10 +143,9 @@ Public Class Form7
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles btn_Render. It saves image1, not whatever render_preview
-    ''' currently shows.
+    ''' Saves image1, not whatever render_preview currently shows.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Render.Click
+    Private Sub btn_Render_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Render.Click
         ' Any error from the dialog or the save jumps to es, which reports it.
         On Error GoTo es
         Savefile.DefaultExt = "png"
@@ -173,7 +172,7 @@ es:
 
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         slot1.Image = My.Resources.clear
         slot2.Image = My.Resources.clear
         slot3.Image = My.Resources.clear
