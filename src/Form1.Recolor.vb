@@ -16,25 +16,23 @@ Partial Public Class Form1
                 'hair
                 gn.Clear(Color.Transparent)
 
-                Dim temp As New Bitmap(96, 96)
-
                 ' Only the hair layer can take a custom image. Form5's picture box must hold an
                 ' image for this copy to be made.
                 If chkCustumize.Checked Then
-                    Dim temp1 As New Bitmap(Form5.PictureBox1.Image)
+                    Dim custom As New Bitmap(Form5.PictureBox1.Image)
 
                     ' Drawing into a 96 by 96 rectangle scales artwork of any size to the layer
                     ' size.
-                    gn.DrawImage(temp1, 0, 0, 96, 96)
+                    gn.DrawImage(custom, 0, 0, 96, 96)
                     hcolorPreview.Image = img
 
                 Else
 
                     ' Scroll values start at 0 and file numbers at 1, so a value of 0 loads
                     ' hair1.png.
-                    Dim temp2 As New Bitmap(resourcesPath + "/hair/hair" + CStr(hairScroll.Value + 1) + ".png")
+                    Dim pic As New Bitmap(resourcesPath + "/hair/hair" + CStr(hairScroll.Value + 1) + ".png")
 
-                    gn.DrawImage(temp2, 0, 0, 96, 96)
+                    gn.DrawImage(pic, 0, 0, 96, 96)
                     hcolorPreview.Image = img
 
                 End If
@@ -59,10 +57,9 @@ Partial Public Class Form1
             Case 1
                 'eyebrow
                 gn2.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/brow/brow" + CStr(BrowScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/brow/brow" + CStr(BrowScroll.Value + 1) + ".png")
 
-                gn2.DrawImage(temp2, 0, 0, 96, 96)
+                gn2.DrawImage(pic, 0, 0, 96, 96)
                 bcolorPreview.Image = img2
 
 
@@ -79,10 +76,9 @@ Partial Public Class Form1
             Case 2
                 'eyes
                 gn3.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/eyes/eye" + CStr(EyeScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/eyes/eye" + CStr(EyeScroll.Value + 1) + ".png")
 
-                gn3.DrawImage(temp2, 0, 0, 96, 96)
+                gn3.DrawImage(pic, 0, 0, 96, 96)
                 ecolorpreview.Image = img3
 
                 Dim matrix3 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -95,10 +91,9 @@ Partial Public Class Form1
             Case 3
                 'nose
                 gn4.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/nose/nose" + CStr(NoseScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/nose/nose" + CStr(NoseScroll.Value + 1) + ".png")
 
-                gn4.DrawImage(temp2, 0, 0, 96, 96)
+                gn4.DrawImage(pic, 0, 0, 96, 96)
                 ncolorpreview.Image = img4
 
                 Dim matrix4 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -112,10 +107,9 @@ Partial Public Class Form1
                 'lip
 
                 gn5.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/lips/lip" + CStr(LipScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/lips/lip" + CStr(LipScroll.Value + 1) + ".png")
 
-                gn5.DrawImage(temp2, 0, 0, 96, 96)
+                gn5.DrawImage(pic, 0, 0, 96, 96)
                 lcolorpreview.Image = img5
 
                 Dim matrix5 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -128,10 +122,9 @@ Partial Public Class Form1
             Case 5
                 'ex
                 gn6.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/Extra/ex" + CStr(ExtraScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/Extra/ex" + CStr(ExtraScroll.Value + 1) + ".png")
 
-                gn6.DrawImage(temp2, 0, 0, 96, 96)
+                gn6.DrawImage(pic, 0, 0, 96, 96)
                 excolorpreview.Image = img6
 
                 Dim matrix6 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -144,10 +137,9 @@ Partial Public Class Form1
             Case 6
                 'clothes
                 gn7.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/clothes/c" + CStr(ClothesScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/clothes/c" + CStr(ClothesScroll.Value + 1) + ".png")
 
-                gn7.DrawImage(temp2, 0, 0, 96, 96)
+                gn7.DrawImage(pic, 0, 0, 96, 96)
                 clocolorpreview.Image = img7
 
                 Dim matrix7 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -160,10 +152,9 @@ Partial Public Class Form1
             Case 7
                 'hat
                 gn8.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
-                Dim temp2 As New Bitmap(resourcesPath + "/hat/hat" + CStr(hatScroll.Value + 1) + ".png")
+                Dim pic As New Bitmap(resourcesPath + "/hat/hat" + CStr(hatScroll.Value + 1) + ".png")
 
-                gn8.DrawImage(temp2, 0, 0, 96, 96)
+                gn8.DrawImage(pic, 0, 0, 96, 96)
                 hatcolorpreview.Image = img8
 
                 Dim matrix8 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}
@@ -176,11 +167,10 @@ Partial Public Class Form1
             Case 8
                 'base
                 gn9.Clear(Color.Transparent)
-                Dim temp As New Bitmap(96, 96)
                 ' The base ignores any scroll value and always loads base1.png.
-                Dim temp2 As New Bitmap(resourcesPath + "Bases/base1.png")
+                Dim pic As New Bitmap(resourcesPath + "Bases/base1.png")
 
-                gn9.DrawImage(temp2, 0, 0, 96, 96)
+                gn9.DrawImage(pic, 0, 0, 96, 96)
                 basecolorpreview.Image = img9
 
                 Dim matrix9 As Single()() = New Single(4)() {New Single() {CSng(Form3.R1.Text), CSng(Form3.G1.Text), CSng(Form3.B1.Text), 0, 0}, New Single() {CSng(Form3.R2.Text), CSng(Form3.G2.Text), CSng(Form3.B2.Text), 0, 0}, New Single() {CSng(Form3.R3.Text), CSng(Form3.G3.Text), CSng(Form3.B3.Text), 0, 0}, New Single() {CSng(Form3.A1.Text), CSng(Form3.A2.Text), CSng(Form3.A3.Text), CSng(Form3.TA.Text), 0}, New Single() {0, 0, 0, 0, 1}}

@@ -1,5 +1,3 @@
-Imports System.ComponentModel.DefaultValueAttribute
-
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -73,21 +71,18 @@ HERROR:
 
     Private Sub cmdprev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprev.Click
         ' Layers are drawn in this order, each over the last and scaled to 96x96: background,
-        ' base, hair, lips, nose, eyes, brows, extras, clothes, hat, front. Moving a block changes
+        ' base, clothes, extras, lips, nose, eyes, brows, hair, hat, front. Moving a block changes
         ' which part covers which.
         g.Clear(Color.Transparent)
         Dim _bg As Bitmap
         ' An empty bgloc means no background is set. A background file that fails to load is
         ' skipped, and the rest of the portrait is still drawn.
         If bgloc <> "" Then
-            On Error GoTo Behaviour
+            On Error GoTo BackgroundDone
             _bg = New Bitmap(bgloc)
             g.DrawImage(_bg, 0, 0, 96, 96)
             PictureBox1.Image = Result
-Behaviour:
-            If Err.Number = 0 Then
-            Else
-            End If
+BackgroundDone:
 
         End If
         Dim _Srcbase As Bitmap
@@ -102,65 +97,63 @@ Behaviour:
             g.DrawImage(_Srcbase, 0, 0, 96, 96)
             PictureBox1.Image = Result
         End If
-        Dim basecolr As Integer
-        basecolr = SkinBaseRoll.Value
         ' Each part is drawn only while its check box is ticked. An unticked part leaves the
         ' layers beneath it showing.
         If v7.Checked = True Then
-            Dim _Hair As New Bitmap(img7)
-            g.DrawImage(_Hair, 0, 0, 96, 96)
+            Dim clothes As New Bitmap(img7)
+            g.DrawImage(clothes, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
         If v6.Checked = True Then
-            Dim _lips As New Bitmap(img6)
-            g.DrawImage(_lips, 0, 0, 96, 96)
+            Dim extras As New Bitmap(img6)
+            g.DrawImage(extras, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
 
         If v5.Checked = True Then
-            Dim _nose As New Bitmap(img5)
-            g.DrawImage(_nose, 0, 0, 96, 96)
+            Dim lips As New Bitmap(img5)
+            g.DrawImage(lips, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
 
         If v4.Checked = True Then
-            Dim _e As New Bitmap(img4)
-            g.DrawImage(_e, 0, 0, 96, 96)
+            Dim nose As New Bitmap(img4)
+            g.DrawImage(nose, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
         If v3.Checked = True Then
-            Dim _Browse As New Bitmap(img3)
-            g.DrawImage(_Browse, 0, 0, 96, 96)
+            Dim eyes As New Bitmap(img3)
+            g.DrawImage(eyes, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
         End If
 
         If v2.Checked = True Then
-            Dim _Extras As New Bitmap(img2)
-            g.DrawImage(_Extras, 0, 0, 96, 96)
+            Dim brows As New Bitmap(img2)
+            g.DrawImage(brows, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
 
         If v1.Checked = True Then
-            Dim _Clothes As New Bitmap(img)
-            g.DrawImage(_Clothes, 0, 0, 96, 96)
+            Dim hair As New Bitmap(img)
+            g.DrawImage(hair, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
         End If
         If v8.Checked = True Then
-            Dim _hat As New Bitmap(img8)
-            g.DrawImage(_hat, 0, 0, 96, 96)
+            Dim hat As New Bitmap(img8)
+            g.DrawImage(hat, 0, 0, 96, 96)
             PictureBox1.Image = Result
         Else
 
@@ -181,8 +174,8 @@ Behaviour:
     ''' </summary>
     Private Sub SkinBaseRoll_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkinBaseRoll.ValueChanged
         gn9.Clear(Color.Transparent)
-        Dim _Hcolor As New Bitmap(resourcesPath & "Bases/base1.png")
-        gn9.DrawImage(_Hcolor, 0, 0, 96, 96)
+        Dim _Srcbase As New Bitmap(resourcesPath & "Bases/base1.png")
+        gn9.DrawImage(_Srcbase, 0, 0, 96, 96)
         basecolorpreview.Image = _Face
         cmdprev.PerformClick()
     End Sub
@@ -191,8 +184,8 @@ Behaviour:
         gn.Clear(Color.Transparent)
         ' The file name is the scroll value plus one. For example, value 0 loads hair1.png, so the
         ' hair folder must hold hair1 to haircount with no gaps.
-        Dim __Hair As New Bitmap(resourcesPath & "/hair/" & "hair" & hairScroll.Value + 1 & ".png")
-        gn.DrawImage(__Hair, 0, 0, 96, 96)
+        Dim pic As New Bitmap(resourcesPath & "/hair/" & "hair" & hairScroll.Value + 1 & ".png")
+        gn.DrawImage(pic, 0, 0, 96, 96)
         hcolorPreview.Image = _Hair
         cmdprev.PerformClick()
     End Sub

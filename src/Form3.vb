@@ -76,8 +76,6 @@ Public Class Form3
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
 
-        Dim i As Integer
-
     End Sub
 
     Private Sub ccG_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccG.Scroll
@@ -116,8 +114,6 @@ Public Class Form3
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
 
-        Dim i As Integer
-
 
     End Sub
 
@@ -151,8 +147,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
 
     End Sub
@@ -192,8 +186,6 @@ Public Class Form3
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
 
-        Dim i As Integer
-
 
     End Sub
 
@@ -226,8 +218,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
 
     End Sub
@@ -275,8 +265,6 @@ Public Class Form3
         End Select
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
     End Sub
 
@@ -350,8 +338,6 @@ Public Class Form3
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
 
-        Dim i As Integer
-
 
     End Sub
 
@@ -385,8 +371,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
     End Sub
 
     Private Sub cccB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cccB.ValueChanged
@@ -419,8 +403,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
     End Sub
 
@@ -460,8 +442,6 @@ Public Class Form3
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
 
-        Dim i As Integer
-
     End Sub
 
     Private Sub cAG_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cAG.ValueChanged
@@ -493,8 +473,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
     End Sub
 
@@ -528,8 +506,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
     End Sub
 
@@ -567,8 +543,6 @@ Public Class Form3
 
         Form1.cmdRMAP.PerformClick()
         Form1.cmdprev.PerformClick()
-
-        Dim i As Integer
 
     End Sub
 

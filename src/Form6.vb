@@ -42,8 +42,6 @@ Public Class Form6
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim Result As New Bitmap(96, 96)
-        Dim i47 As Image = _Hair
         ' The whole layer is cleared first so the previous position leaves no trace. gn also draws
         ' into _Hair.
         gna.Clear(Color.Transparent)
@@ -61,8 +59,6 @@ Public Class Form6
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim Result As New Bitmap(96, 96)
-        Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         px = px + 1
@@ -71,8 +67,6 @@ Public Class Form6
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim Result As New Bitmap(96, 96)
-        Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         px = px - 1
@@ -81,8 +75,6 @@ Public Class Form6
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim Result As New Bitmap(96, 96)
-        Dim i47 As Image = _Hair
         gna.Clear(Color.Transparent)
         Dim B As New Bitmap(resourcesPath & "/hair/hair" & Form1.hairScroll.Value + 1 & ".png")
         py = py + 1

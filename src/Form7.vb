@@ -185,7 +185,6 @@ es:
         gx.Clear(Color.Transparent)
         ' The preview keeps this placeholder until the next add points it back at image1.
         render_preview.Image = My.Resources.clear
-        Dim bgrn As Graphics
     End Sub
 
     Private Sub Savefile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Savefile.FileOk
